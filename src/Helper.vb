@@ -84,8 +84,10 @@ Namespace Global.Fennoren.Web.Help
         ''' <summary>
         ''' The amount in words as a tax invoice prints it, in rupees and paise with Indian
         ''' grouping: 150025.50 is "Rupees One Lakh Fifty Thousand Twenty Five and Fifty Paise Only".
+        ''' The amount is the database's text, read with a decimal point whatever the culture.
         ''' </summary>
-        Public Shared Function AmountInWords(ByVal Amount As Decimal) As String
+        Public Shared Function AmountInWords(ByVal AmountText As String) As String
+            Dim Amount As Decimal = Decimal.Parse(AmountText, CultureInfo.InvariantCulture)
             Dim Rupees As Long = CLng(Decimal.Truncate(Amount))
             Dim Paise As Long = CLng(Decimal.Round((Amount - Rupees) * 100))
             Dim Words As String = "Rupees " & If(Rupees = 0, "Zero", NumberInWords(Rupees))

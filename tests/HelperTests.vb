@@ -11,7 +11,14 @@ Public Class HelperTests
     <InlineData("123456789.05", "Rupees Twelve Crore Thirty Four Lakh Fifty Six Thousand Seven Hundred Eighty Nine and Five Paise Only")>
     <InlineData("1000000000", "Rupees One Hundred Crore Only")>
     Public Sub AmountInWordsGroupsByCroreLakhAndThousandWithPaise(ByVal Amount As String, ByVal Words As String)
-        Assert.Equal(Words, Helper.AmountInWords(Decimal.Parse(Amount, Globalization.CultureInfo.InvariantCulture)))
+        ' The amount comes as the database writes it, and reads the same where the culture writes a decimal comma.
+        Dim Culture As Globalization.CultureInfo = Globalization.CultureInfo.CurrentCulture
+        Globalization.CultureInfo.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Assert.Equal(Words, Helper.AmountInWords(Amount))
+        Finally
+            Globalization.CultureInfo.CurrentCulture = Culture
+        End Try
     End Sub
 
     <Fact>
