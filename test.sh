@@ -18,7 +18,13 @@ fi
 
 version=$(ls /usr/lib/postgresql | sort -n | tail -n 1)
 pg_lsclusters -h | grep -q "^$version main" || asroot pg_createcluster "$version" main
-pg_lsclusters -h | grep -q "^$version main .* online" || asroot pg_ctlcluster "$version" main start
+if ! pg_lsclusters -h | grep -q "^$version main .* online"; then
+    # A postmaster that was killed leaves its socket lock behind; its pid may since belong to another process.
+    lock=/var/run/postgresql/.s.PGSQL.$(pg_lsclusters -h | awk -v v="$version" '$1 == v && $2 == "main" {print $3}').lock
+    pid=$(head -n 1 "$lock" 2>/dev/null || true)
+    [ -z "$pid" ] || ps -o stat=,comm= -p "$pid" | grep -Eq '^[^Z][^ ]* +postgres$' || asroot rm -f "$lock"
+    asroot pg_ctlcluster "$version" main start
+fi
 
 cs=$(sed -n 's/.*connectionString="\([^"]*\)".*/\1/p' example/Web.config)
 setting() { tr ';' '\n' <<<"$cs" | sed -n "s/^$1=//p"; }
