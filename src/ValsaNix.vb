@@ -172,7 +172,7 @@ Public Class ValsaNix
             Citi_nameSupp = XmlnodeStoreDetailCus.Attributes("CityName").Value
 
             Errorcheck = "9"
-            Dim xrIxviBexbill As New RWBill4ValsaNix()
+            Dim xrBill As New RWBill4ValsaNix()
 
             '(OptionKey: IPPrintHeaderMsg1 - "TAX / CST INVOICE" else other value from store options.)
 
@@ -181,12 +181,12 @@ Public Class ValsaNix
             ' invoice title is used.
             tax_CST_INVOICE = Helper.GetOptionValue4ParamKey("IPPrintHeaderMsg1", StoreCode, Con, Nothing)
             If tax_CST_INVOICE <> "" Then
-                xrIxviBexbill.HeaderMsg.Text = tax_CST_INVOICE
+                xrBill.HeaderMsg.Text = tax_CST_INVOICE
             Else
-                xrIxviBexbill.HeaderMsg.Text = "TAX / CST INVOICE"
+                xrBill.HeaderMsg.Text = "TAX / CST INVOICE"
             End If
 
-            xrIxviBexbill.cellStoreBrandName.Text = StoreBrandName
+            xrBill.cellStoreBrandName.Text = StoreBrandName
             SBStoreDetail1.Append(XmlnodeStoreDetailCus.Attributes("StoreName").Value + vbCrLf)
             If XmlnodeStoreDetailCus.Attributes("Address1").Value <> "" Then
                 SBStoreDetail1.Append(XmlnodeStoreDetailCus.Attributes("Address1").Value + ",")
@@ -227,7 +227,7 @@ Public Class ValsaNix
                 SBStoreDetail1.Append("CST : " + XmlnodeStoreDetailCus.Attributes("CSTNumber").Value + vbCrLf)
             End If
 
-            xrIxviBexbill.CellStoreAddress.Text = SBStoreDetail1.ToString
+            xrBill.CellStoreAddress.Text = SBStoreDetail1.ToString
 
             'ADD SUPPLIER ADDRESS
             Errorcheck = "10"
@@ -259,9 +259,9 @@ Public Class ValsaNix
             ' filled only when its details were loaded above.
             If Val(XmlnodeHead.Attributes("SupplierCode").Value) <> 0 Then
                 If XmlnodeStoreDetailCus.Attributes("StoreBrandName").Value <> "" Then
-                    xrIxviBexbill.cellCustomerName.Text = XmlnodeStoreDetailCus.Attributes("StoreBrandName").Value
+                    xrBill.cellCustomerName.Text = XmlnodeStoreDetailCus.Attributes("StoreBrandName").Value
                 Else
-                    xrIxviBexbill.cellCustomerName.Text = XmlnodeStoreDetailCus.Attributes("StoreName").Value
+                    xrBill.cellCustomerName.Text = XmlnodeStoreDetailCus.Attributes("StoreName").Value
                 End If
 
                 SBCustomerDetail.Append(XmlnodeStoreDetailCus.Attributes("StoreName").Value + vbCrLf)
@@ -305,7 +305,7 @@ Public Class ValsaNix
                     SBCustomerDetail.Append("CST : " + XmlnodeStoreDetailCus.Attributes("CSTNumber").Value + vbCrLf)
                 End If
 
-                xrIxviBexbill.cellCusAddress.Text = SBCustomerDetail.ToString
+                xrBill.cellCusAddress.Text = SBCustomerDetail.ToString
             End If
             Errorcheck = "12"
 
@@ -336,23 +336,23 @@ Public Class ValsaNix
             End If
 
             Errorcheck = "15"
-            xrIxviBexbill.CellDCNo.Text = "NO : " & TransactionNumber
-            xrIxviBexbill.CellDate.Text = "Date : " & XmlnodeHead.Attributes("GRNDate").Value
-            xrIxviBexbill.lblRefISDate.Text = "Date :" & XmlnodeHead.Attributes("InvoiceDate").Value
-            xrIxviBexbill.lblRefISNO.Text = "   Ref IS Number:  " & XmlnodeHead.Attributes("InvoiceNumber").Value
-            xrIxviBexbill.lblRemarks.Text = XmlnodeHead.Attributes("Remarks").Value
+            xrBill.CellDCNo.Text = "NO : " & TransactionNumber
+            xrBill.CellDate.Text = "Date : " & XmlnodeHead.Attributes("GRNDate").Value
+            xrBill.lblRefISDate.Text = "Date :" & XmlnodeHead.Attributes("InvoiceDate").Value
+            xrBill.lblRefISNO.Text = "   Ref IS Number:  " & XmlnodeHead.Attributes("InvoiceNumber").Value
+            xrBill.lblRemarks.Text = XmlnodeHead.Attributes("Remarks").Value
 
-            xrIxviBexbill.DataSource = ds
-            xrIxviBexbill.DataMember = "Products"
+            xrBill.DataSource = ds
+            xrBill.DataMember = "Products"
 
-            xrIxviBexbill.CellSNo.DataBindings.Add("Text", ds, "Products.SNo")
-            xrIxviBexbill.CellProdCode.DataBindings.Add("Text", ds, "Products.ProductCode")
-            xrIxviBexbill.cellProductName.DataBindings.Add("Text", ds, "Products.ProductName")
-            xrIxviBexbill.CellUOM.DataBindings.Add("Text", ds, "Products.Units")
-            xrIxviBexbill.cellQty.DataBindings.Add("Text", ds, "Products.Qty")
-            xrIxviBexbill.celltax.DataBindings.Add("Text", ds, "Products.PTax")
-            xrIxviBexbill.cellRate.DataBindings.Add("Text", ds, "Products.Rate4Adidas")
-            xrIxviBexbill.cellAmount.DataBindings.Add("Text", ds, "Products.Amount")
+            xrBill.CellSNo.DataBindings.Add("Text", ds, "Products.SNo")
+            xrBill.CellProdCode.DataBindings.Add("Text", ds, "Products.ProductCode")
+            xrBill.cellProductName.DataBindings.Add("Text", ds, "Products.ProductName")
+            xrBill.CellUOM.DataBindings.Add("Text", ds, "Products.Units")
+            xrBill.cellQty.DataBindings.Add("Text", ds, "Products.Qty")
+            xrBill.celltax.DataBindings.Add("Text", ds, "Products.PTax")
+            xrBill.cellRate.DataBindings.Add("Text", ds, "Products.Rate4Adidas")
+            xrBill.cellAmount.DataBindings.Add("Text", ds, "Products.Amount")
 
             Errorcheck = "16"
             '====End Of rBill========================================================
@@ -365,34 +365,34 @@ Public Class ValsaNix
             ParamTable.Add("BNumber", Print_TransactionNumber)
             ParamTable.Add("SCode", Print_StoreCode)
             ParamTable.Add("Mode", 2)
-            xrIxviBexbill.lblTaxBreakup.Text = IPPrintHelper.GetTaxBreakUp(ParamTable, Con, Nothing)
-            xrIxviBexbill.lblForStoreBrand.Text = "For " & StoreBrandName
-            xrIxviBexbill.celltotItems.Text = Count.ToString
+            xrBill.lblTaxBreakup.Text = IPPrintHelper.GetTaxBreakUp(ParamTable, Con, Nothing)
+            xrBill.lblForStoreBrand.Text = "For " & StoreBrandName
+            xrBill.celltotItems.Text = Count.ToString
 
             ' The printed total is GrossAmount minus ROD, using the amount precision. For example,
             ' a gross of 1050.40 and an ROD of 0.40 print as 1050.00 at two decimals.
-            xrIxviBexbill.CellTotalAmount.Text = Format((Val(XmlnodeHead.Attributes("GrossAmount").Value) - Val(XmlnodeHead.Attributes("ROD").Value)), FormattedPrecision4Amt)
+            xrBill.CellTotalAmount.Text = Format((Val(XmlnodeHead.Attributes("GrossAmount").Value) - Val(XmlnodeHead.Attributes("ROD").Value)), FormattedPrecision4Amt)
             ' This is the sum of the Qty column, not an amount.
-            xrIxviBexbill.cellTotalQty.Text = tot_Amt
+            xrBill.cellTotalQty.Text = tot_Amt
             'Amount in words 
-            xrIxviBexbill.CellAmountInWords.Text = Helper.AmountInWords(XmlnodeHead.Attributes("InvoiceAmount").Value)
+            xrBill.CellAmountInWords.Text = Helper.AmountInWords(XmlnodeHead.Attributes("InvoiceAmount").Value)
 
             ' This is the sum of the TotalTax column over the real lines.
-            xrIxviBexbill.CellTaxAmt1.Text = Format(tot_itemdisc, FormattedPrecision4Amt)
-            xrIxviBexbill.cellrod.Text = XmlnodeHead.Attributes("ROD").Value
-            xrIxviBexbill.cellTotal.Text = XmlnodeHead.Attributes("InvoiceAmount").Value
+            xrBill.CellTaxAmt1.Text = Format(tot_itemdisc, FormattedPrecision4Amt)
+            xrBill.cellrod.Text = XmlnodeHead.Attributes("ROD").Value
+            xrBill.cellTotal.Text = XmlnodeHead.Attributes("InvoiceAmount").Value
 
             Errorcheck = "17"
             ' A store-specific terms file named after the store code takes priority over the
             ' shared Terms.rtf. If neither exists, no terms are loaded. MapPath needs a live
             ' HttpContext, so this only works inside a web request.
             If File.Exists(System.Web.HttpContext.Current.Request.MapPath("/shopaid/invoicepages/internalbills/" & Print_StoreCode & ".rtf")) Then
-                xrIxviBexbill.XrRTFTerms.LoadFile(System.Web.HttpContext.Current.Request.MapPath("/shopaid/invoicepages/internalbills/" & Print_StoreCode & ".rtf"))
+                xrBill.XrRTFTerms.LoadFile(System.Web.HttpContext.Current.Request.MapPath("/shopaid/invoicepages/internalbills/" & Print_StoreCode & ".rtf"))
             ElseIf File.Exists(System.Web.HttpContext.Current.Request.MapPath("/shopaid/invoicepages/internalbills/Terms.rtf")) Then
-                xrIxviBexbill.XrRTFTerms.LoadFile(System.Web.HttpContext.Current.Request.MapPath("/shopaid/invoicepages/internalbills/Terms.rtf"))
+                xrBill.XrRTFTerms.LoadFile(System.Web.HttpContext.Current.Request.MapPath("/shopaid/invoicepages/internalbills/Terms.rtf"))
             End If
             Errorcheck = "18"
-            Return xrIxviBexbill
+            Return xrBill
         Catch ex As Exception
             ' The Errorcheck value marks the last stage reached, so a failure can be traced to the
             ' step it came from.
