@@ -47,7 +47,7 @@ Public Class ValsaNix
             Dim SBStoreDetail1 As New System.Text.StringBuilder
             Dim SBCustomerDetail As New System.Text.StringBuilder
             Dim SBStoreDetails As New System.Text.StringBuilder
-            Dim XmlHeader As XmlDocument
+            Dim XmlDetail As XmlDocument
             Dim i As Integer
 
             Dim Precision4Quantity As String
@@ -57,12 +57,12 @@ Public Class ValsaNix
             Dim tot_Amt As Decimal = 0.0
             Dim tot_itemdisc As Decimal = 0.0
             Dim total As Decimal
-            Dim xmlHeader1 As XmlDocument
+            Dim XmlHeader As XmlDocument
 
-            Dim testReader As StringReader
+            Dim detailReader As StringReader
             Dim ds As DataSet
-            Dim stringHeader As String
-            Dim StringHeaderDetail As String
+            Dim StringDetail As String
+            Dim StringHeader As String
             Dim StringStoreDetailCus As String
 
             Dim xmlStoreDetailCus As XmlDocument
@@ -82,7 +82,7 @@ Public Class ValsaNix
             ' "IS42".
             TransactionNumber = Print_TransactionSeries & Print_TransactionNumber
 
-            StringHeaderDetail = IPPrintHelper.GetBillCopyHeader4Print(Con, ParamTable)
+            StringHeader = IPPrintHelper.GetBillCopyHeader4Print(Con, ParamTable)
 
             Errorcheck = "3"
 
@@ -108,37 +108,37 @@ Public Class ValsaNix
                 FormattedPrecision4Amt = Helper.GetPrecision4FormatFnc(CInt(Precision4Amount))
             End If
 
-            stringHeader = IPPrintHelper.GetBillCopyDetail4Print(Con, ParamTable, FormattedPrecision4Amt, FormattedPrecision4Qty)
+            StringDetail = IPPrintHelper.GetBillCopyDetail4Print(Con, ParamTable, FormattedPrecision4Amt, FormattedPrecision4Qty)
 
             Errorcheck = "4"
 
             ' The stored procedures return either XML containing BillInfo or an error text. The
             ' text is rethrown with the procedure name so the failing call can be identified.
-            If StringHeaderDetail.Contains("<BillInfo>") Then
-                xmlHeader1 = New XmlDocument()
-                xmlHeader1.LoadXml(StringHeaderDetail)
+            If StringHeader.Contains("<BillInfo>") Then
+                XmlHeader = New XmlDocument()
+                XmlHeader.LoadXml(StringHeader)
             Else
-                Throw New ApplicationException(StringHeaderDetail + " - ssp_BillCopyHeader4Print")
+                Throw New ApplicationException(StringHeader + " - ssp_BillCopyHeader4Print")
             End If
 
-            If stringHeader.Contains("<BillInfo>") Then
-                XmlHeader = New XmlDocument()
-                XmlHeader.LoadXml(stringHeader)
+            If StringDetail.Contains("<BillInfo>") Then
+                XmlDetail = New XmlDocument()
+                XmlDetail.LoadXml(StringDetail)
             Else
-                Throw New ApplicationException(stringHeader + " - ssp_BillCopyDetail4Print")
+                Throw New ApplicationException(StringDetail + " - ssp_BillCopyDetail4Print")
             End If
 
             Errorcheck = "5"
 
             '========GET and read rBill record from actual table  =========================
-            testReader = New StringReader(stringHeader)
+            detailReader = New StringReader(StringDetail)
             ' The bindings below use "Products.<column>". They need the first table read from the
             ' detail XML to be named Products.
             ds = New DataSet("Products")
             ' Read the XML data into the DataSet.
-            ds.ReadXml(testReader)
+            ds.ReadXml(detailReader)
 
-            XmlnodeHead = xmlHeader1.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
+            XmlnodeHead = XmlHeader.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
 
             Dim ds60 As New DataSet()
 
