@@ -54,8 +54,8 @@ Public Class ValsaNix
             Dim Precision4Amount As String
             Dim FormattedPrecision4Qty As String
             Dim FormattedPrecision4Amt As String
-            Dim tot_Amt As Decimal = 0.0
-            Dim tot_itemdisc As Decimal = 0.0
+            Dim tot_Qty As Decimal = 0.0
+            Dim tot_Tax As Decimal = 0.0
             Dim total As Decimal
             Dim XmlHeader As XmlDocument
 
@@ -68,7 +68,7 @@ Public Class ValsaNix
             Dim xmlStoreDetailCus As XmlDocument
             Dim XmlnodeHead As XmlNode
 
-            tot_Amt = 0.0
+            tot_Qty = 0.0
 
             Dim StoreBrandName As String
 
@@ -315,8 +315,8 @@ Public Class ValsaNix
             ' Totals are summed before the blank rows are added. The padded rows hold DBNull, and
             ' adding DBNull to a Decimal would throw.
             For Each Dr As DataRow In ds.Tables(0).Rows
-                tot_Amt += Dr("Qty")
-                tot_itemdisc += Dr("TotalTax")
+                tot_Qty += Dr("Qty")
+                tot_Tax += Dr("TotalTax")
                 total += Dr("Amount")
 
             Next
@@ -372,13 +372,12 @@ Public Class ValsaNix
             ' The printed total is GrossAmount minus ROD, using the amount precision. For example,
             ' a gross of 1050.40 and an ROD of 0.40 print as 1050.00 at two decimals.
             xrBill.CellTotalAmount.Text = Format((Val(XmlnodeHead.Attributes("GrossAmount").Value) - Val(XmlnodeHead.Attributes("ROD").Value)), FormattedPrecision4Amt)
-            ' This is the sum of the Qty column, not an amount.
-            xrBill.cellTotalQty.Text = tot_Amt
+            xrBill.cellTotalQty.Text = tot_Qty
             'Amount in words 
             xrBill.CellAmountInWords.Text = Helper.AmountInWords(XmlnodeHead.Attributes("InvoiceAmount").Value)
 
             ' This is the sum of the TotalTax column over the real lines.
-            xrBill.CellTaxAmt1.Text = Format(tot_itemdisc, FormattedPrecision4Amt)
+            xrBill.CellTaxAmt1.Text = Format(tot_Tax, FormattedPrecision4Amt)
             xrBill.cellrod.Text = XmlnodeHead.Attributes("ROD").Value
             xrBill.cellTotal.Text = XmlnodeHead.Attributes("InvoiceAmount").Value
 
