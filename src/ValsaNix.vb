@@ -46,7 +46,6 @@ Public Class ValsaNix
             ParamTable = New Hashtable
             Dim SBStoreDetail1 As New System.Text.StringBuilder
             Dim SBCustomerDetail As New System.Text.StringBuilder
-            Dim SBStoreDetails As New System.Text.StringBuilder
             Dim XmlDetail As XmlDocument
             Dim i As Integer
 
@@ -139,8 +138,6 @@ Public Class ValsaNix
             ds.ReadXml(detailReader)
 
             XmlnodeHead = XmlHeader.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
-
-            Dim ds60 As New DataSet()
 
             Errorcheck = "6"
 
